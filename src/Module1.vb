@@ -1,4 +1,4 @@
-Module Module1
+Public Module Module1
     Public Function StrLeft(ByVal InString As String, ByVal LeftLen As Integer) As String
 
         ' Blank-only text gives an empty string here, while StrRight returns it unchanged.
